@@ -38,10 +38,10 @@ Public Class Form1
                txtControlName.Text = "" Then
                 MsgBox("Required Fields" & strTilte, MsgBoxStyle.Exclamation, "Mandatory Fields")
             Else
-                ' The first-step inputs are locked so the header built below stays matched to
-                ' every row added later, until Reset unlocks them.
+                ' The first-step inputs and this button are locked so the header built below
+                ' stays matched to every row added later, until Reset unlocks them.
                 ddlControlType.Enabled = False : ddlControlEvent.Enabled = False
-                txtControlName.Enabled = False
+                txtControlName.Enabled = False : btnStartBuildEvent.Enabled = False
 
                 grpSecond.Enabled = True
                 grpThird.Enabled = True
@@ -125,6 +125,7 @@ Public Class Form1
     Private Sub btnAssignValue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAssignValue.Click
         Dim frm As New frmAssign
         frm.ShowDialog()
+        frm.Dispose()
         ' ShowDialog blocks until the dialog closes, so the preview is rebuilt only after it
         ' returns.
         ShowTheScript()
@@ -166,6 +167,7 @@ Public Class Form1
         Try
             Dim frmValid As New frmIF
             frmValid.ShowDialog()
+            frmValid.Dispose()
             ShowTheScript()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "Undefined Error")

@@ -13,7 +13,8 @@ Module ModScript
         Try
             Dim i As Integer
             Dim k As Integer
-            For i = 0 To pArr.Length - 1
+            ' Walking back from the end, each insert shifts only lines already checked.
+            For i = pArr.Length - 1 To 0 Step -1
                 If pArr(i) = pstrAfterItem Then
                     ' Using the old length as the upper bound grows the array by one, e.g. 4 items
                     ' become 5.
@@ -54,7 +55,7 @@ Module ModScript
                     If strThenElaseScript = "Else" Then
                         ' For the else branch, lines go in only when the matched line directly
                         ' follows "}" and "else", so they land inside the else block.
-                        If pArr(i - 1) = "else" And pArr(i - 2) = "}" Then
+                        If i > 1 AndAlso pArr(i - 1) = "else" AndAlso pArr(i - 2) = "}" Then
                             ReDim Preserve pArr(pArr.Length + 2)
                             For k = pArr.Length - 1 To i + 3 Step -1
                                 pArr(k) = pArr(k - 3)
@@ -110,7 +111,8 @@ Module ModScript
         End Try
     End Sub
     Public Sub _GenerateJavaStatementScript(ByVal strControlName As String, ByVal strControlProperty As String, ByVal strValue As String, ByRef pstrProperty As String)
-        Dim strProperty As String
+        ' Other property names pass through unchanged.
+        Dim strProperty As String = pstrProperty
         Try
             Select Case pstrProperty
                 Case "Enabled"

@@ -77,8 +77,8 @@ Public Class frmAssign
                 ReDim Preserve arrCode(arrCode.Length)
                 arrCode(arrCode.Length - 1) = "     " & txtControlName.Text & "." & ddlControlProperty.Text & " = " & ddlValues.Text
                 _GenerateJavaStatementScript(txtControlName.Text, ddlControlProperty.Text, ddlValues.Text, ddlControlProperty.Text)
+                Me.Close()
             End If
-            Me.Close()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "Undefined Error")
         End Try

@@ -74,10 +74,9 @@ Public Class frmAssignIF
                 ' The same assignment is stored as separate parts, with "{" between name and
                 ' property.
                 InsertItemInArray(arrIFscript, txtControlName.Text, "{", ddlControlProperty.Text, ddlValues.Text)
+                ' Only an insert closes the dialog; after the warning it stays open to be completed.
+                Me.Close()
             End If
-            ' Reached on both branches, so the dialog closes after the warning as well as after an
-            ' insert.
-            Me.Close()
         Catch ex As Exception
             MsgBox(Err.Description, _
                    MsgBoxStyle.Critical, _

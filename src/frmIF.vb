@@ -140,7 +140,7 @@ Public Class frmIF
 
     Private Sub btnThen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThen.Click
         Try
-            If Me.txtControlName.Text <> "" AndAlso ddlControlProperty.SelectedIndex <> -1 AndAlso ddlControlType.SelectedIndex <> -1 AndAlso (txtValue.Text <> "" Or ddlValues.SelectedIndex <> -1) Then
+            If Me.txtControlName.Text <> "" AndAlso ddlControlProperty.SelectedIndex <> -1 AndAlso ddlControlType.SelectedIndex <> -1 AndAlso (txtValue.Visible And txtValue.Text <> "" Or ddlValues.Visible And ddlValues.SelectedIndex <> -1) Then
                 ' Free text is wrapped in double quotes, while the True/False choice is used bare.
                 ' For example, Name = "abc" but Enabled = True.
                 Dim strValue As String = IIf(txtValue.Visible = False, ddlValues.Text, """" & txtValue.Text & """")

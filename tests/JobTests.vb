@@ -61,6 +61,7 @@ Public Class JobTests
         Dim frm = StartForm1()
         StartMethod(frm, 0, "txtAge")
         Assert.IsType(Of frmAssign)(Modal(frm.btnAssignValue, Sub(dlg) Assign(dlg, 1, "chkAdult", "Enabled", "False")))
+        frm.btnStartBuildEvent.PerformClick()
         Assert.Equal("     chkAdult.Enabled = False", frm.rtxtScript.Lines(2))
         Assert.Equal({"    var JchkAdult;", "    JchkAdult=document.getElementById(""chkAdult"");", "    JchkAdult.disabled=true;"},
                      arrScript.Skip(2))
@@ -68,6 +69,7 @@ Public Class JobTests
         Modal(frm.btnAssignValue, Sub(dlg)
                                       DirectCast(dlg, frmAssign).txtControlName.Text = "txtName"
                                       Assert.Equal("Required Fields", Message(Modal(DirectCast(dlg, frmAssign).btnInsert)))
+                                      Assert.True(dlg.Visible)
                                   End Sub)
         Assert.Equal(5, arrScript.Length)
         Assert.Equal(5, frm.rtxtScript.Lines.Length)
@@ -89,7 +91,10 @@ Public Class JobTests
                 ifForm.txtValue.Text = "18"
                 Assert.Null(Modal(ifForm.btnThen))
                 Assert.Equal("you must assign at least one statement before End If", Message(Modal(ifForm.btnEndIF)))
-                Modal(ifForm.btnAssignThenValue, Sub(a) Assign(a, 1, "chkAdult", "Checked", "True"))
+                Modal(ifForm.btnAssignThenValue, Sub(a)
+                                                     Assert.Equal("Required Fields", Message(Modal(DirectCast(a, frmAssignIF).btnInsert)))
+                                                     Assign(a, 1, "chkAdult", "Checked", "True")
+                                                 End Sub)
                 ifForm.btnElse.PerformClick()
                 Assert.Equal("you must assign at least one statement before End If", Message(Modal(ifForm.btnEndIF)))
                 Modal(ifForm.btnAssignElseValue, Sub(a) Assign(a, 2, "rdoMinor", "Enabled", "False"))

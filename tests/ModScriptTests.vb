@@ -14,9 +14,16 @@ Public Class ModScriptTests
 
     <Fact>
     Public Sub InsertAfter_PutsTheLineRightAfterItsAnchor()
-        Dim lines = {"IF", "Then", "     a", "Else"}
+        Dim lines = {"IF", "Then", "     a", "Then"}
         InsertItemInArray(lines, "Then", "     b")
-        Assert.Equal({"IF", "Then", "     b", "     a", "Else"}, lines)
+        Assert.Equal({"IF", "Then", "     b", "     a", "Then", "     b"}, lines)
+    End Sub
+
+    <Fact>
+    Public Sub Statement_PassesAnotherPropertyThrough()
+        arrScript = {}
+        _GenerateJavaStatementScript("txtA", "Visible", "false", "Visible")
+        Assert.Equal("    JtxtA.Visible=false;", arrScript(2))
     End Sub
 
     <Fact>
