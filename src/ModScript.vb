@@ -2,8 +2,8 @@ Module ModScript
     Public arrCode() As String
     Public arrIF() As String
     Public arrIFscript() As String
-    Public strThenElaseScript As String
-    Public strThenElase As String
+    Public strThenElseScript As String
+    Public strThenElse As String
     Public arrScript() As String
 
     ''' <summary>
@@ -52,7 +52,7 @@ Module ModScript
                 If pArr(i) = pstrAfterItem Then
                     ' Module state picks the branch, and any value other than "Then" or "Else"
                     ' inserts nothing. Only the first qualifying match is used.
-                    If strThenElaseScript = "Else" Then
+                    If strThenElseScript = "Else" Then
                         ' For the else branch, lines go in only when the matched line directly
                         ' follows "}" and "else", so they land inside the else block.
                         If i > 1 AndAlso pArr(i - 1) = "else" AndAlso pArr(i - 2) = "}" Then
@@ -67,7 +67,7 @@ Module ModScript
                             pArr(i + 3) = "    J" & pstrControlName & "." & pstrControlProperty & "=" & pstrValue & ";"
                             Exit Sub
                         End If
-                    ElseIf strThenElaseScript = "Then" Then
+                    ElseIf strThenElseScript = "Then" Then
                         ReDim Preserve pArr(pArr.Length + 2)
                         For k = pArr.Length - 1 To i + 3 Step -1
                             pArr(k) = pArr(k - 3)

@@ -70,7 +70,7 @@ Public Class frmAssignIF
             Else
                 ' Five-space indent, e.g. name txtAge, property Enabled, value False gives "
                 ' txtAge.Enabled = False".
-                InsertItemInArray(arrIF, strThenElase, "     " & txtControlName.Text & "." & ddlControlProperty.Text & " = " & ddlValues.Text)
+                InsertItemInArray(arrIF, strThenElse, "     " & txtControlName.Text & "." & ddlControlProperty.Text & " = " & ddlValues.Text)
                 ' The same assignment is stored as separate parts, with "{" between name and
                 ' property.
                 InsertItemInArray(arrIFscript, txtControlName.Text, "{", ddlControlProperty.Text, ddlValues.Text)

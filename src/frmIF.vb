@@ -175,8 +175,8 @@ Public Class frmIF
         Try
             Dim frmBuildIFStatement As New frmAssignIF
             ' Both flags are set before ShowDialog so they hold "Then" while frmAssignIF is open.
-            strThenElase = "Then"
-            strThenElaseScript = "Then"
+            strThenElse = "Then"
+            strThenElseScript = "Then"
             frmBuildIFStatement.ShowDialog()
             Call ViewScript()
         Catch ex As Exception
@@ -207,8 +207,8 @@ Public Class frmIF
         Try
             Dim frmBuildIFStatement As New frmAssignIF
             ' Same as the Then branch, but the flags hold "Else".
-            strThenElase = "Else"
-            strThenElaseScript = "Else"
+            strThenElse = "Else"
+            strThenElseScript = "Else"
             frmBuildIFStatement.ShowDialog()
             Call ViewScript()
         Catch ex As Exception

@@ -30,7 +30,7 @@ Public Class ModScriptTests
     Public Sub InsertStatement_NeedsTheBlockOfTheBranchInForce()
         Dim block = {"var JtxtB;", "JtxtB=document.getElementById(""txtB"");", "if(JtxtB.value==1)", "{"}
         For Each branch In {"Else", Nothing}
-            strThenElaseScript = branch
+            strThenElseScript = branch
             Dim lines = block.ToArray()
             InsertItemInArray(lines, "txtA", "{", "Text", "1")
             Assert.Equal(block, lines)
