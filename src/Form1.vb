@@ -80,13 +80,13 @@ Public Class Form1
     Private Sub btnReset_Click(ByVal sender As System.Object, _
                                ByVal e As System.EventArgs) Handles btnReset.Click
         Try
-            _DefaulView()
+            _DefaultView()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "Undefined Error")
         End Try
     End Sub
 
-    Private Sub _DefaulView()
+    Private Sub _DefaultView()
         rtxtJavaScript.Text = "" : rtxtScript.Text = "" : btnCopy.Enabled = False
         ddlControlType.Enabled = True : ddlControlType.SelectedIndex = -1
         ddlControlEvent.Enabled = True : ddlControlEvent.SelectedIndex = -1
@@ -156,7 +156,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            _DefaulView()
+            _DefaultView()
             _fillControlTypeDDL()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "Undefined Error")
@@ -216,7 +216,7 @@ Public Class Form1
     End Sub
 
     Private Sub rtxtJavaScript_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxtJavaScript.TextChanged
-        ' This handler only ever enables Copy; _DefaulView disables it when the text is
+        ' This handler only ever enables Copy; _DefaultView disables it when the text is
         ' cleared.
         If rtxtJavaScript.Text <> "" Then
             btnCopy.Enabled = True

@@ -34,10 +34,10 @@ Public Class frmAssign
     End Sub
 
     Private Sub frmAssign_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        _DefaulView()
+        _DefaultView()
     End Sub
 
-    Private Sub _DefaulView()
+    Private Sub _DefaultView()
         ddlControlType.SelectedIndex = -1
         ddlControlProperty.SelectedIndex = -1
         ddlValues.SelectedIndex = -1

@@ -22,10 +22,10 @@ Public Class frmAssignIF
     End Sub
 
     Private Sub frmAssign_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        _DefaulView()
+        _DefaultView()
     End Sub
 
-    Private Sub _DefaulView()
+    Private Sub _DefaultView()
         'it clears the selection of the combo boxes
         ddlControlType.SelectedIndex = -1
         ddlControlProperty.SelectedIndex = -1
