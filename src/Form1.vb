@@ -30,13 +30,12 @@ Public Class Form1
     Private Sub btnStartBuildEvent_Click(ByVal sender As System.Object, _
                                          ByVal e As System.EventArgs) Handles btnStartBuildEvent.Click
         Try
-            Dim strTilte As String = Nothing
             Dim strMume As String = Nothing
 
             If ddlControlEvent.SelectedIndex = -1 Or _
                ddlControlType.SelectedIndex = -1 Or _
                txtControlName.Text = "" Then
-                MsgBox("Required Fields" & strTilte, MsgBoxStyle.Exclamation, "Mandatory Fields")
+                MsgBox("Required Fields", MsgBoxStyle.Exclamation, "Mandatory Fields")
             Else
                 ' The first-step inputs and this button are locked so the header built below
                 ' stays matched to every row added later, until Reset unlocks them.
@@ -212,7 +211,7 @@ Public Class Form1
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         ' Passing True keeps the copied text on the clipboard after the application exits.
-        Clipboard.SetDataObject(rtxtJavaScript.Text.ToString, True)
+        Clipboard.SetDataObject(rtxtJavaScript.Text, True)
     End Sub
 
     Private Sub rtxtJavaScript_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxtJavaScript.TextChanged
