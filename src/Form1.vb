@@ -30,7 +30,7 @@ Public Class Form1
     Private Sub btnStartBuildEvent_Click(ByVal sender As System.Object, _
                                          ByVal e As System.EventArgs) Handles btnStartBuildEvent.Click
         Try
-            Dim strMume As String = Nothing
+            Dim strEventAttribute As String = Nothing
 
             If ddlControlEvent.SelectedIndex = -1 Or _
                ddlControlType.SelectedIndex = -1 Or _
@@ -51,21 +51,21 @@ Public Class Form1
                 arrCode(1) = ""
 
                 ReDim Preserve arrScript(1)
-                ' CheckedChanged maps to the onclick attribute and onchange maps to itself;
-                ' any other event text leaves strMume as Nothing, which concatenates as empty.
+                ' CheckedChanged maps to the onclick attribute and onchange maps to itself; any
+                ' other event text leaves strEventAttribute as Nothing, which concatenates as empty.
                 If ddlControlEvent.Text = "CheckedChanged" Then
-                    strMume = "onclick"
+                    strEventAttribute = "onclick"
                 ElseIf ddlControlEvent.Text = "onchange" Then
-                    strMume = "onchange"
+                    strEventAttribute = "onchange"
                 End If
 
                 ' Chr(34) is a double quote. With the name txtAge and the event onchange, this
                 ' yields function txtAge_onchange() and a hint to add
                 ' onchange="txtAge_onchange()" to the tag.
                 arrScript(0) = "<script lang=" & Chr(34) & "javascript" & Chr(34) & " type=" & Chr(34) & "text/javascript" & Chr(34) & " >" & System.Environment.NewLine & _
-                               "function " & txtControlName.Text & "_" & strMume & "()" & System.Environment.NewLine & _
+                               "function " & txtControlName.Text & "_" & strEventAttribute & "()" & System.Environment.NewLine & _
                                "{" & System.Environment.NewLine & _
-                               "// Add to your Control tag " & strMume & "=" & Chr(34) & txtControlName.Text & "_" & strMume & "()" & Chr(34)
+                               "// Add to your Control tag " & strEventAttribute & "=" & Chr(34) & txtControlName.Text & "_" & strEventAttribute & "()" & Chr(34)
                 arrScript(1) = ""
 
                 ShowTheScript()
