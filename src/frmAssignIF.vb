@@ -21,7 +21,7 @@ Public Class frmAssignIF
         End Try
     End Sub
 
-    Private Sub frmAssign_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssignIF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _DefaultView()
     End Sub
 

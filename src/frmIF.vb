@@ -21,7 +21,7 @@ Public Class frmIF
         End Try
     End Sub
 
-    Private Sub ddlControlType_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlControlType.SelectedIndexChanged
+    Private Sub ddlControlType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlControlType.SelectedIndexChanged
         Try
             Select Case ddlControlType.Text
                 Case "TextBox"
